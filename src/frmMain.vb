@@ -107,7 +107,7 @@ Public Class frmMain
         ' characters that must stay unescaped. For example, He said "hi", a line break, then Bye
         ' becomes "He said ""hi""" & ControlChars.CrLf & "Bye".
         txtCode.Text = "MessageBox.Show(" & Chr(34) & _
-        txtMessage.Text.Replace(Chr(34), Chr(34) & Chr(34)).Replace(Microsoft.VisualBasic.vbNewLine, Chr(34) & " & ControlChars.CrLf & " & Chr(34)) & _
+        txtMessage.Text.Replace(Chr(34), Chr(34) & Chr(34)).Replace(Environment.NewLine, Chr(34) & " & ControlChars.CrLf & " & Chr(34)) & _
         Chr(34) & ", " & Chr(34) & txtCaption.Text.Replace(Chr(34), Chr(34) & Chr(34)) & Chr(34) & ", MessageBoxButtons." & ButtonChoice.ToString & ", MessageBoxIcon." & IconChoice.ToString & ")"
     End Sub
 

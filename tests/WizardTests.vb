@@ -1,3 +1,11 @@
+Public Class TestForm
+    Inherits MessageBox_Wizard.frmMain
+
+    Public Sub New()
+        Show()
+    End Sub
+End Class
+
 Public Class WizardTests
 
     <Fact>
@@ -8,6 +16,18 @@ Public Class WizardTests
             Dim running As Boolean = Not p.HasExited
             If running Then p.Kill()
             Assert.True(running)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateCodeTurnsTypedLineBreakIntoCrLf()
+        Using f As New TestForm
+            f.txtMessage.Text = "He said ""hi""" & Environment.NewLine & "Bye"
+            f.txtCaption.Text = "My ""Title"""
+            f.rdoYesNo.PerformClick()
+            f.rdoQuestion.PerformClick()
+            f.btnCode.PerformClick()
+            Assert.Equal("MessageBox.Show(""He said """"hi"""""" & ControlChars.CrLf & ""Bye"", ""My """"Title"""""", MessageBoxButtons.YesNo, MessageBoxIcon.Question)", f.txtCode.Text)
         End Using
     End Sub
 End Class
