@@ -98,9 +98,10 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Builds one VB line from the current inputs. Enum ToString gives the member name, so YesNo
-    ''' with Question yields MessageBoxButtons.YesNo, MessageBoxIcon.Question. The caption only has
-    ''' its quotes doubled, since its box is single-line.
+    ''' Builds one VB line from the current inputs. Enum ToString gives the buttons' member name. An
+    ''' icon value has other names too (Information is also Asterisk), so the icon is named by the text
+    ''' of its checked radio button. YesNo with Question yields MessageBoxButtons.YesNo,
+    ''' MessageBoxIcon.Question. The caption only has its quotes doubled, since its box is single-line.
     ''' </summary>
     Private Sub btnCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCode.Click
         ' Quotes are doubled before line breaks are swapped, because the swap adds quote
@@ -108,7 +109,7 @@ Public Class frmMain
         ' becomes "He said ""hi""" & ControlChars.CrLf & "Bye".
         txtCode.Text = "MessageBox.Show(" & Chr(34) & _
         txtMessage.Text.Replace(Chr(34), Chr(34) & Chr(34)).Replace(Environment.NewLine, Chr(34) & " & ControlChars.CrLf & " & Chr(34)) & _
-        Chr(34) & ", " & Chr(34) & txtCaption.Text.Replace(Chr(34), Chr(34) & Chr(34)) & Chr(34) & ", MessageBoxButtons." & ButtonChoice.ToString & ", MessageBoxIcon." & IconChoice.ToString & ")"
+        Chr(34) & ", " & Chr(34) & txtCaption.Text.Replace(Chr(34), Chr(34) & Chr(34)) & Chr(34) & ", MessageBoxButtons." & ButtonChoice.ToString & ", MessageBoxIcon." & GroupBox2.Controls.OfType(Of RadioButton)().First(Function(r) r.Checked).Text & ")"
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
