@@ -153,7 +153,7 @@ Public Class WizardTests
             f.MenuItem2.PerformClick()
             Assert.True(f.IsDisposed)
         End Using
-        ' Without a window manager a shown form stays Normal under Xvfb, so these forms are not shown.
+        ' Without a window manager a shown form stays Normal under Xvfb, so this form is not shown.
         Using f As New TestForm(shown:=False)
             f.ClickOn(f.PictureBox2)
             Assert.Equal(FormWindowState.Minimized, f.WindowState)
