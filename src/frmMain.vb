@@ -123,11 +123,10 @@ Public Class frmMain
     Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         If e.Button = MouseButtons.Left Then
-            ' The offset is the negated click point, shifted further by the system frame border
-            ' and caption height. Say a click at (50, 10) with a 4-pixel border and an 18-pixel
-            ' caption gives (-54, -32).
-            Dim xOffset As Integer = -e.X - SystemInformation.FrameBorderSize.Width
-            Dim yOffset As Integer = -e.Y - SystemInformation.CaptionHeight - SystemInformation.FrameBorderSize.Height
+            ' The offset is the negated click point, as the borderless form has no frame or
+            ' caption. Say a click at (50, 10) gives (-50, -10).
+            Dim xOffset As Integer = -e.X
+            Dim yOffset As Integer = -e.Y
             Me.mouseOffset = New Point(xOffset, yOffset)
             isMouseDown = True
         End If
@@ -141,7 +140,7 @@ Public Class frmMain
             ' Get the new location of the mouse.
             Dim mPos As Point = MousePosition
             ' The cursor's screen position plus the stored offset becomes the new form location.
-            ' With the offset above, a cursor at (400, 300) puts the form at (346, 268).
+            ' With the offset above, a cursor at (400, 300) puts the form at (350, 290).
             mPos.Offset(mouseOffset.X, mouseOffset.Y)
             ' Set the location of the form to the new position.
             Me.Location = mPos

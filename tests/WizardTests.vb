@@ -134,8 +134,7 @@ Public Class WizardTests
             Assert.Equal(start, f.Location)
             f.Press(MouseButtons.Left, 50, 10)
             f.MoveCursorTo(400, 300)
-            Dim dragged As New Point(400 - 50 - SystemInformation.FrameBorderSize.Width,
-                                     300 - 10 - SystemInformation.CaptionHeight - SystemInformation.FrameBorderSize.Height)
+            Dim dragged As New Point(400 - 50, 300 - 10)
             Assert.Equal(dragged, f.Location)
             f.Release(MouseButtons.Left)
             f.MoveCursorTo(500, 400)
