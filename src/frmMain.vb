@@ -14,11 +14,11 @@ Public Class frmMain
     Dim isMouseDown As Boolean = False
 
     ''' <summary>
-    ''' Zero is MessageBoxButtons.OK and MessageBoxIcon.None, matching the radio buttons checked at
-    ''' design time. This lets preview and code work before any choice is made.
+    ''' OK and None match the radio buttons checked at design time. This lets preview and code work
+    ''' before any choice is made.
     ''' </summary>
-    Dim ButtonChoice As MessageBoxButtons = 0
-    Dim IconChoice As MessageBoxIcon = 0
+    Dim ButtonChoice As MessageBoxButtons = MessageBoxButtons.OK
+    Dim IconChoice As MessageBoxIcon = MessageBoxIcon.None
 
     ''' <summary>
     ''' CheckedChanged also fires for the button being unchecked, so each handler writes only when
