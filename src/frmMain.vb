@@ -125,9 +125,7 @@ Public Class frmMain
         If e.Button = MouseButtons.Left Then
             ' The offset is the negated click point, as the borderless form has no frame or
             ' caption. Say a click at (50, 10) gives (-50, -10).
-            Dim xOffset As Integer = -e.X
-            Dim yOffset As Integer = -e.Y
-            Me.mouseOffset = New Point(xOffset, yOffset)
+            Me.mouseOffset = New Point(-e.X, -e.Y)
             isMouseDown = True
         End If
 
